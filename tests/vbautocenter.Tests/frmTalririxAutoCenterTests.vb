@@ -8,6 +8,18 @@ Public Class frmTalririxAutoCenterTests
         Return frm
     End Function
 
+    ' Opens the form and prices README's example: $20,000.00 with the Stereo System and the
+    ' Pearlized finish, less a trade-in of 1500.
+    Private Function OpenPricedForm() As frmTalririxAutoCenter
+        Dim frm As frmTalririxAutoCenter = OpenForm()
+        frm.txtSalesPrice.Text = "$20,000.00"
+        frm.txtTradeIn.Text = "1500"
+        frm.chkStereo.Checked = True
+        frm.radPearlized.Checked = True
+        frm.btnCalculate.PerformClick()
+        Return frm
+    End Function
+
     ' Clicks the item, reads the message box it opens while it is open, closes it, and returns its
     ' title and text.
     Private Function ReadMessageBox(ByVal item As ToolStripMenuItem) As String()
@@ -51,20 +63,15 @@ Public Class frmTalririxAutoCenterTests
     End Sub
 
     <Fact>
-    Public Sub CalculatePriceAddsExtrasTaxesThemAndSubtractsTheTradeIn()
-        Dim frm As frmTalririxAutoCenter = OpenForm()
-
-        ' Standard finish adds nothing; tax is on price plus extras, before the trade-in.
-        frm.txtSalesPrice.Text = "$20,000.00"
-        frm.txtTradeIn.Text = "1500"
-        frm.chkStereo.Checked = True
-        frm.btnCalculate.PerformClick()
-        Assert.Equal({"$425.76", "$1,634.06", "$22,059.82", "$20,559.82"}, _
+    Public Sub CalculatePriceAddsExtrasAndTaxThenSubtractsTheTradeIn()
+        Dim frm As frmTalririxAutoCenter = OpenPricedForm()
+        Assert.Equal({"$771.48", "$1,661.72", "$22,433.20", "$20,933.20"}, _
             {frm.lblAccessories.Text, frm.lblTax.Text, frm.lblSubtotal.Text, frm.lblAmount.Text})
 
-        frm.radPearlized.Checked = True
+        ' Standard finish adds nothing; tax is on price plus extras, before the trade-in.
+        frm.radStandard.Checked = True
         frm.btnCalculate.PerformClick()
-        Assert.Equal({"$771.48", "$1,661.72", "$22,433.20", "$20,933.20"}, _
+        Assert.Equal({"$425.76", "$1,634.06", "$22,059.82", "$20,559.82"}, _
             {frm.lblAccessories.Text, frm.lblTax.Text, frm.lblSubtotal.Text, frm.lblAmount.Text})
 
         ' The finishes are exclusive; all accessories together; a trade-in larger than the subtotal.
@@ -93,34 +100,25 @@ Public Class frmTalririxAutoCenterTests
 
     <Fact>
     Public Sub ClearResetsTheFormFromTheButtonAndTheMenu()
-        Dim frm As frmTalririxAutoCenter = OpenForm()
+        Dim frm As frmTalririxAutoCenter = Nothing
         For Each clear As Action In {Sub() frm.btnClear.PerformClick(), _
                                      Sub() frm.ClearToolStripMenuItem.PerformClick()}
-            frm.chkStereo.Checked = True
+            frm = OpenPricedForm()
             frm.chkLeather.Checked = True
             frm.chkNavigation.Checked = True
-            frm.radCustomized.Checked = True
-            frm.txtSalesPrice.Text = "20000"
-            frm.txtTradeIn.Text = "1500"
-            frm.btnCalculate.PerformClick()
             clear()
             Assert.Equal("False False False True False False $0.00 $0.00    ", String.Join(" ", _
                 frm.chkStereo.Checked, frm.chkLeather.Checked, frm.chkNavigation.Checked, _
                 frm.radStandard.Checked, frm.radPearlized.Checked, frm.radCustomized.Checked, _
                 frm.txtSalesPrice.Text, frm.txtTradeIn.Text, frm.lblAccessories.Text, frm.lblTax.Text, _
                 frm.lblSubtotal.Text, frm.lblAmount.Text))
+            frm.Close()
         Next
-        frm.Close()
     End Sub
 
     <Fact>
     Public Sub PaymentsReportsTenYearsOfMonthlyPaymentsOnTheAmountDue()
-        Dim frm As frmTalririxAutoCenter = OpenForm()
-        frm.txtSalesPrice.Text = "$20,000.00"
-        frm.txtTradeIn.Text = "1500"
-        frm.chkStereo.Checked = True
-        frm.radPearlized.Checked = True
-        frm.btnCalculate.PerformClick()
+        Dim frm As frmTalririxAutoCenter = OpenPricedForm()
         Dim box As String() = ReadMessageBox(frm.FinancesToolStripMenuItem1)
         Assert.Equal("Payments Calculated at 3% Interest", box(0))
         Dim lines As String() = box(1).Split({vbCrLf}, StringSplitOptions.None)
