@@ -47,7 +47,7 @@ Partial Class frmTalririxAutoCenter
     Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents FinancesToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PaymentsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents chkNavigation As System.Windows.Forms.CheckBox
 
     <System.Diagnostics.DebuggerStepThrough()> _
@@ -82,7 +82,7 @@ Partial Class frmTalririxAutoCenter
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.FinancesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.CalculatePriceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.FinancesToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.PaymentsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.GroupBox1.SuspendLayout()
@@ -332,7 +332,7 @@ Partial Class frmTalririxAutoCenter
         '
         'FinancesToolStripMenuItem
         '
-        Me.FinancesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CalculatePriceToolStripMenuItem, Me.FinancesToolStripMenuItem1})
+        Me.FinancesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CalculatePriceToolStripMenuItem, Me.PaymentsToolStripMenuItem})
         Me.FinancesToolStripMenuItem.Name = "FinancesToolStripMenuItem"
         Me.FinancesToolStripMenuItem.Size = New System.Drawing.Size(61, 20)
         Me.FinancesToolStripMenuItem.Text = "Fi&nances"
@@ -343,11 +343,11 @@ Partial Class frmTalririxAutoCenter
         Me.CalculatePriceToolStripMenuItem.Size = New System.Drawing.Size(155, 22)
         Me.CalculatePriceToolStripMenuItem.Text = "Calculate Price"
         '
-        'FinancesToolStripMenuItem1
+        'PaymentsToolStripMenuItem
         '
-        Me.FinancesToolStripMenuItem1.Name = "FinancesToolStripMenuItem1"
-        Me.FinancesToolStripMenuItem1.Size = New System.Drawing.Size(155, 22)
-        Me.FinancesToolStripMenuItem1.Text = "Payments"
+        Me.PaymentsToolStripMenuItem.Name = "PaymentsToolStripMenuItem"
+        Me.PaymentsToolStripMenuItem.Size = New System.Drawing.Size(155, 22)
+        Me.PaymentsToolStripMenuItem.Text = "Payments"
         '
         'HelpToolStripMenuItem
         '

@@ -143,8 +143,8 @@ Public Class frmTalririxAutoCenter
 
     End Sub
 
-    Private Sub FinancesToolStripMenuItem1_Click(ByVal sender As System.Object, _
-        ByVal e As System.EventArgs) Handles FinancesToolStripMenuItem1.Click
+    Private Sub PaymentsToolStripMenuItem_Click(ByVal sender As System.Object, _
+        ByVal e As System.EventArgs) Handles PaymentsToolStripMenuItem.Click
 
         Dim i As Integer
         Dim strReport As String = ""

@@ -119,7 +119,7 @@ Public Class frmTalririxAutoCenterTests
     <Fact>
     Public Sub PaymentsReportsTenYearsOfMonthlyPaymentsOnTheAmountDue()
         Dim frm As frmTalririxAutoCenter = OpenPricedForm()
-        Dim box As String() = ReadMessageBox(frm.FinancesToolStripMenuItem1)
+        Dim box As String() = ReadMessageBox(frm.PaymentsToolStripMenuItem)
         Assert.Equal("Payments Calculated at 3% Interest", box(0))
         Dim lines As String() = box(1).Split({vbCrLf}, StringSplitOptions.None)
         Assert.Equal(10, lines.Length)
