@@ -161,7 +161,7 @@ Public Class frmTalririxAutoCenter
 
             ' This keeps a trailing line break off the last line.
             If i < 10 Then
-                strReport &= Chr(13) & Chr(10)
+                strReport &= vbCrLf
             End If
 
         Next
@@ -175,7 +175,7 @@ Public Class frmTalririxAutoCenter
     Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, _
         ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
 
-        MessageBox.Show("Form designed by Dr. Jane Doe" & Chr(13) & Chr(10) & _
+        MessageBox.Show("Form designed by Dr. Jane Doe" & vbCrLf & _
             "Form additions and programming by John Roe", _
             "About", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
