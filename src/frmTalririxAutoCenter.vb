@@ -99,7 +99,7 @@ Public Class frmTalririxAutoCenter
 
 #End Region
 
-#Region " Codes System "
+#Region " Event Procedures "
 
     Private Sub btnCalculate_Click(ByVal sender As System.Object, _
         ByVal e As System.EventArgs) Handles btnCalculate.Click
