@@ -87,13 +87,9 @@ Public Class frmTalririxAutoCenter
         ' c is the monthly interest rate, in decimal form
         ' n is the number of monthly payments
 
-        Dim decMonthlyPayment As Decimal
-
         ' c must not be zero: the denominator becomes 0, and the NaN result cannot be converted to
         ' Decimal. For example, L = 10000, c = 0.0025 and n = 12 give about 846.94.
-        decMonthlyPayment = L * (c * Pow(1 + c, n)) / (Pow(1 + c, n) - 1)
-
-        Return decMonthlyPayment
+        Return L * (c * Pow(1 + c, n)) / (Pow(1 + c, n) - 1)
 
     End Function
 
